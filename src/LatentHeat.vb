@@ -98,7 +98,7 @@ Public Class LatentHeat
                     BTUHR = Format(Enthalpy * (FlowRate * 3600), "Standard") + " Btu/h"
                     AnsBTUHR = Enthalpy * (FlowRate * 3600)
                     ' 2.326 turns Btu/lb into kJ/kg and 0.4536 turns lb into kg, so kJ/kg times
-                    ' kg/s is kW. For example, 232.6 times 0.9072 gives about 211.02 kW.
+                    ' kg/s is kW. For example, 232.6 times 0.9072 gives about 211.01 kW.
                     AnsKWL = Format(Enthalpy * 2.326 * (FlowRate * 0.4536), "Standard") + " kW"
                     ' 0.000393015 is British hp per Btu/h and 0.000398466 is metric hp per Btu/h.
                     ' For example, 720,000 Btu/h gives about 282.97 hp (British).

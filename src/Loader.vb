@@ -1,0 +1,3 @@
+Public Class Loader
+
+End Class
