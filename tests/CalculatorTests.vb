@@ -44,7 +44,7 @@ Public Class CalculatorTests
                          Catch ex As Exception
                              failure = ExceptionDispatchInfo.Capture(ex)
                          Finally
-                             KeepFonts()
+                             KeepOpenForms()
                              Forms.LatentHeat = Nothing
                              Forms.Sensibleheat = Nothing
                              Forms.Main = Nothing
@@ -57,23 +57,13 @@ Public Class CalculatorTests
         If failure IsNot Nothing Then failure.Throw()
     End Sub
 
-    Private Shared ReadOnly KeptFonts As New List(Of System.Drawing.Font)()
+    ' Every form opened stays referenced to the end of the run, so that Mono never finalizes its
+    ' fonts on another thread while the UI thread makes new ones: libgdiplus can then free a font
+    ' family twice and abort the run.
+    Private Shared ReadOnly KeptForms As New List(Of Form)()
 
-    ''' <summary>
-    ''' Holds on to the fonts of every open form, so that none is finalized on another thread while
-    ''' the UI thread makes new ones: libgdiplus can then free a font family twice and abort.
-    ''' </summary>
-    Private Shared Sub KeepFonts()
-        For Each form As Form In Application.OpenForms
-            KeepFonts(form)
-        Next
-    End Sub
-
-    Private Shared Sub KeepFonts(control As Control)
-        KeptFonts.Add(control.Font)
-        For Each child As Control In control.Controls
-            KeepFonts(child)
-        Next
+    Private Shared Sub KeepOpenForms()
+        KeptForms.AddRange(Application.OpenForms.Cast(Of Form)())
     End Sub
 
     ''' <summary>Clicks button and returns the text of the message box it opens, closing it; Nothing if none opens.</summary>
@@ -83,6 +73,7 @@ Public Class CalculatorTests
             AddHandler timer.Tick, Sub()
                                        Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
                                        If box Is Nothing Then Exit Sub
+                                       KeptForms.Add(box)
                                        text = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
                                        box.Close()
                                    End Sub
@@ -110,7 +101,7 @@ Public Class CalculatorTests
             .MFRadioButton.Checked = (flow = "MF")
             .VFRadioButton.Checked = (flow = "VF")
             Dim message = MessageOf(.NextButton)
-            KeepFonts()
+            KeepOpenForms()
             Return message
         End With
     End Function
