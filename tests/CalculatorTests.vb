@@ -88,12 +88,6 @@ Public Class CalculatorTests
         Forms.Main.Show()
         Application.DoEvents()
         With Forms.Main
-            .SIUnitsRadioButton.Checked = False
-            .USRadioButton.Checked = False
-            .LHRadioButton.Checked = False
-            .SHRadioButton.Checked = False
-            .MFRadioButton.Checked = False
-            .VFRadioButton.Checked = False
             .SIUnitsRadioButton.Checked = (units = "SI")
             .USRadioButton.Checked = (units = "US")
             .LHRadioButton.Checked = (heat = "LH")
