@@ -60,7 +60,7 @@ Public Class LatentHeat
     'Upon Clicking the Link Label1, the code will open a browser with this link
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         On Error Resume Next
-        Process.Start("www.garretor.example")
+        Process.Start("www.garretor-software.example")
     End Sub
 
     'This Event Procedure will perform the calculation for the latent heat method

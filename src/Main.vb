@@ -45,19 +45,22 @@ Public Class Main
             If LHRadioButton.Checked = True Then
 
 
-                ' Showing one calculation screen closes the other, while this start screen stays
-                ' open.
+                ' The chosen screen is closed first, so that it loads the current choices when it
+                ' is shown. Showing one calculation screen closes the other, while this start
+                ' screen stays open.
+                LatentHeat.Close()
                 LatentHeat.Visible = True
                 Sensibleheat.Close()
 
             End If
             If SHRadioButton.Checked = True Then
+                Sensibleheat.Close()
                 Sensibleheat.Visible = True
                 LatentHeat.Close()
             End If
 
         Catch ex As Exception
-            MsgBox("An has occurred " & ex.Message, MsgBoxStyle.Critical)
+            MsgBox("An Error has occurred " & ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

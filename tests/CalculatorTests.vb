@@ -196,7 +196,10 @@ Public Class CalculatorTests
     <InlineData("US", "MF", "lb/h lb/s lb/d", "Btu/lb", "Btu/lb F", "F", "lb/ft3")>
     <InlineData("US", "VF", "ft3/h ft3/s ft3/d", "Btu/lb", "Btu/lb F", "F", "lb/ft3")>
     Public Sub Screens_ShowTheUnitsOfTheChoice(units As String, flow As String, flowUnits As String, enthalpy As String, heatCapacity As String, temperature As String, density As String)
+        ' Each screen is first opened for the other units and flow, so Next must reload it.
+        Dim otherUnits = If(units = "SI", "US", "SI"), otherFlow = If(flow = "MF", "VF", "MF")
         OnUi(Sub()
+                 ChooseAndNext(otherUnits, "LH", otherFlow)
                  ChooseAndNext(units, "LH", flow)
                  With Forms.LatentHeat
                      Assert.Equal(flowUnits, String.Join(" ", .FRComboBox.Items.Cast(Of String)()))
@@ -204,6 +207,7 @@ Public Class CalculatorTests
                      Assert.Equal(density, .DensityUnitLabel.Text)
                      Assert.Equal(flow = "VF", .DensityTextBox.Enabled)
                  End With
+                 ChooseAndNext(otherUnits, "SH", otherFlow)
                  ChooseAndNext(units, "SH", flow)
                  With Forms.Sensibleheat
                      Assert.Equal(flowUnits, String.Join(" ", .FRComboBox.Items.Cast(Of String)()))
