@@ -25,7 +25,7 @@ Partial Class Sensibleheat
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Sensibleheat))
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me.Temp2Label = New System.Windows.Forms.Label()
+        Me.Temp2UnitLabel = New System.Windows.Forms.Label()
         Me.Temp2TextBox = New System.Windows.Forms.TextBox()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.TempInUnitLabel = New System.Windows.Forms.Label()
@@ -45,7 +45,7 @@ Partial Class Sensibleheat
         Me.Label2 = New System.Windows.Forms.Label()
         Me.SHCUnitLabel = New System.Windows.Forms.Label()
         Me.SHCTextBox = New System.Windows.Forms.TextBox()
-        Me.EnthalpyLabel = New System.Windows.Forms.Label()
+        Me.SHCLabel = New System.Windows.Forms.Label()
         Me.FRComboBox = New System.Windows.Forms.ComboBox()
         Me.FRTextBox = New System.Windows.Forms.TextBox()
         Me.FRLabel = New System.Windows.Forms.Label()
@@ -57,7 +57,7 @@ Partial Class Sensibleheat
         'GroupBox1
         '
         Me.GroupBox1.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.GroupBox1.Controls.Add(Me.Temp2Label)
+        Me.GroupBox1.Controls.Add(Me.Temp2UnitLabel)
         Me.GroupBox1.Controls.Add(Me.Temp2TextBox)
         Me.GroupBox1.Controls.Add(Me.Label3)
         Me.GroupBox1.Controls.Add(Me.TempInUnitLabel)
@@ -77,7 +77,7 @@ Partial Class Sensibleheat
         Me.GroupBox1.Controls.Add(Me.Label2)
         Me.GroupBox1.Controls.Add(Me.SHCUnitLabel)
         Me.GroupBox1.Controls.Add(Me.SHCTextBox)
-        Me.GroupBox1.Controls.Add(Me.EnthalpyLabel)
+        Me.GroupBox1.Controls.Add(Me.SHCLabel)
         Me.GroupBox1.Controls.Add(Me.FRComboBox)
         Me.GroupBox1.Controls.Add(Me.FRTextBox)
         Me.GroupBox1.Controls.Add(Me.FRLabel)
@@ -88,14 +88,14 @@ Partial Class Sensibleheat
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "Sensible Heat Method"
         '
-        'Temp2Label
+        'Temp2UnitLabel
         '
-        Me.Temp2Label.AutoSize = True
-        Me.Temp2Label.Location = New System.Drawing.Point(222, 116)
-        Me.Temp2Label.Name = "Temp2Label"
-        Me.Temp2Label.Size = New System.Drawing.Size(10, 13)
-        Me.Temp2Label.TabIndex = 38
-        Me.Temp2Label.Text = "-"
+        Me.Temp2UnitLabel.AutoSize = True
+        Me.Temp2UnitLabel.Location = New System.Drawing.Point(222, 116)
+        Me.Temp2UnitLabel.Name = "Temp2UnitLabel"
+        Me.Temp2UnitLabel.Size = New System.Drawing.Size(10, 13)
+        Me.Temp2UnitLabel.TabIndex = 38
+        Me.Temp2UnitLabel.Text = "-"
         '
         'Temp2TextBox
         '
@@ -284,15 +284,15 @@ Partial Class Sensibleheat
         Me.SHCTextBox.TabIndex = 4
         Me.SHCTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'EnthalpyLabel
+        'SHCLabel
         '
-        Me.EnthalpyLabel.AutoSize = True
-        Me.EnthalpyLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EnthalpyLabel.Location = New System.Drawing.Point(6, 62)
-        Me.EnthalpyLabel.Name = "EnthalpyLabel"
-        Me.EnthalpyLabel.Size = New System.Drawing.Size(128, 15)
-        Me.EnthalpyLabel.TabIndex = 3
-        Me.EnthalpyLabel.Text = "Specific Heat Capacity"
+        Me.SHCLabel.AutoSize = True
+        Me.SHCLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SHCLabel.Location = New System.Drawing.Point(6, 62)
+        Me.SHCLabel.Name = "SHCLabel"
+        Me.SHCLabel.Size = New System.Drawing.Size(128, 15)
+        Me.SHCLabel.TabIndex = 3
+        Me.SHCLabel.Text = "Specific Heat Capacity"
         '
         'FRComboBox
         '
@@ -354,7 +354,7 @@ Partial Class Sensibleheat
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents SHCUnitLabel As System.Windows.Forms.Label
     Friend WithEvents SHCTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents EnthalpyLabel As System.Windows.Forms.Label
+    Friend WithEvents SHCLabel As System.Windows.Forms.Label
     Friend WithEvents FRComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents FRTextBox As System.Windows.Forms.TextBox
     Friend WithEvents FRLabel As System.Windows.Forms.Label
@@ -362,7 +362,7 @@ Partial Class Sensibleheat
     Friend WithEvents TempInUnitLabel As System.Windows.Forms.Label
     Friend WithEvents TempInTextBox As System.Windows.Forms.TextBox
     Friend WithEvents TempINLabel As System.Windows.Forms.Label
-    Friend WithEvents Temp2Label As System.Windows.Forms.Label
+    Friend WithEvents Temp2UnitLabel As System.Windows.Forms.Label
     Friend WithEvents Temp2TextBox As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
 End Class

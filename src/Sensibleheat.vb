@@ -22,7 +22,7 @@ Public Class Sensibleheat
             Call SetUnits(FRComboBox)
             SHCUnitLabel.Text = SHCUnit
             TempInUnitLabel.Text = TemperatureUnit
-            Temp2Label.Text = TemperatureUnit
+            Temp2UnitLabel.Text = TemperatureUnit
             DensityUnitLabel.Text = DensityUnit
 
         Catch ex As Exception

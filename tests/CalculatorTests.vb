@@ -213,7 +213,7 @@ Public Class CalculatorTests
                      Assert.Equal(flowUnits, String.Join(" ", .FRComboBox.Items.Cast(Of String)()))
                      Assert.Equal(heatCapacity, .SHCUnitLabel.Text)
                      Assert.Equal(temperature, .TempInUnitLabel.Text)
-                     Assert.Equal(temperature, .Temp2Label.Text)
+                     Assert.Equal(temperature, .Temp2UnitLabel.Text)
                      Assert.Equal(density, .DensityUnitLabel.Text)
                      Assert.Equal(flow = "VF", .DensityTextBox.Enabled)
                  End With
